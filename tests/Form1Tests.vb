@@ -26,6 +26,12 @@ Public Class Form1Tests
         Next
     End Sub
 
+    Private Shared Sub AssertPreviewsMirror(ByVal source As Bitmap, ByVal form As Flip_Flopper.Form1)
+        AssertMirror(source, form.pic_Flip.Image, True, False)
+        AssertMirror(source, form.pic_Flop.Image, False, True)
+        AssertMirror(source, form.pic_FlipFlop.Image, True, True)
+    End Sub
+
     Private Shared Function Shown(Optional ByVal source As Bitmap = Nothing) As Flip_Flopper.Form1
         Dim form As New Flip_Flopper.Form1()
         If source IsNot Nothing Then form.pic_SourceImage.Image = source
@@ -48,9 +54,7 @@ Public Class Form1Tests
     Sub Start_MirrorsTheSourceIntoTheThreePreviews()
         Dim source = Sample(5, 3)
         Using form = Shown(source)
-            AssertMirror(source, form.pic_Flip.Image, True, False)
-            AssertMirror(source, form.pic_Flop.Image, False, True)
-            AssertMirror(source, form.pic_FlipFlop.Image, True, True)
+            AssertPreviewsMirror(source, form)
         End Using
     End Sub
 
@@ -79,9 +83,7 @@ Public Class Form1Tests
             ClickAndAnswer(form.btn_Load, path)
             Assert.Equal(path, form.pic_location)
             AssertMirror(source, form.pic_SourceImage.Image, False, False)
-            AssertMirror(source, form.pic_Flip.Image, True, False)
-            AssertMirror(source, form.pic_Flop.Image, False, True)
-            AssertMirror(source, form.pic_FlipFlop.Image, True, True)
+            AssertPreviewsMirror(source, form)
         End Using
     End Sub
 
