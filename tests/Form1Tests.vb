@@ -69,8 +69,12 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    Private Shared Function TempPath(ByVal extension As String) As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & extension)
+    End Function
+
     Private Shared Function SavedSample(ByVal source As Bitmap) As String
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".bmp")
+        Dim path = TempPath(".bmp")
         source.Save(path, ImageFormat.Bmp)
         Return path
     End Function
@@ -106,7 +110,7 @@ Public Class Form1Tests
     <InlineData("btn_SaveFlipFlop", 3, "gif", True, True, 48)>
     Sub Save_WritesThePreviewInTheChosenType(ByVal button As String, ByVal typeIndex As Integer, ByVal extension As String, ByVal flip As Boolean, ByVal flop As Boolean, ByVal tolerance As Integer)
         Dim source = Sample(32, 24)
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & "." & extension)
+        Dim path = TempPath("." & extension)
         Using form = Shown(source)
             ClickAndAnswer(CType(form.Controls(button), Button), path, typeIndex)
         End Using
@@ -118,7 +122,7 @@ Public Class Form1Tests
 
     <Fact>
     Sub Save_CancelWritesNoFile()
-        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())).FullName
+        Dim folder = IO.Directory.CreateDirectory(TempPath("")).FullName
         Environment.CurrentDirectory = folder
         Using form = Shown()
             ClickAndAnswer(form.btn_SaveFlip, Nothing)
