@@ -124,8 +124,17 @@ Public Class Form1
             ' Selects the bitmap filter, since the index counts from 1.
             .FilterIndex = 2
             If .ShowDialog() = DialogResult.OK Then
-                src_Image = Image.FromFile(.FileName)
+                Dim old_Image As Bitmap = src_Image
+                Try
+                    src_Image = Image.FromFile(.FileName)
+                Catch ex As Exception When TypeOf ex Is OutOfMemoryException OrElse TypeOf ex Is InvalidCastException
+                    ' Not an image, or a metafile rather than a bitmap: the shown image stays.
+                    MessageBox.Show(.FileName & " cannot be loaded as a bitmap image.", "LOAD")
+                    Exit Sub
+                End Try
                 pic_SourceImage.Image = Nothing
+                ' Releases the file that the previous load holds open; the default image has none.
+                If pic_location <> "" Then old_Image.Dispose()
                 pic_SourceImage.Image = src_Image
                 pic_location = .FileName
                 new_Image = True

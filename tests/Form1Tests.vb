@@ -91,6 +91,20 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    ' Plain text, and a Windows metafile that is an image but no bitmap.
+    <Theory>
+    <InlineData("bm90IGFuIGltYWdl")>
+    <InlineData("183GmgAAAAAAAGQAZACgBQAAAACxUgEACQAAAxYAAAAAAAUAAAAAAAUAAAALAgAAAAAFAAAADAJkAGQAAwAAAAAA")>
+    Sub Load_AFileThatIsNoBitmapKeepsTheShownImage(ByVal contents As String)
+        Dim path = TempPath(".dat")
+        IO.File.WriteAllBytes(path, Convert.FromBase64String(contents))
+        Using form = Shown()
+            Dim before = {form.pic_SourceImage.Image, form.pic_Flip.Image, form.pic_Flop.Image, form.pic_FlipFlop.Image}
+            Assert.Equal("LOAD", ClickAndAnswer(form.btn_Load, path, 1))
+            Assert.Equal(before, {form.pic_SourceImage.Image, form.pic_Flip.Image, form.pic_Flop.Image, form.pic_FlipFlop.Image})
+        End Using
+    End Sub
+
     <Fact>
     Sub Load_CancelAfterALoadChangesNothing()
         Dim path = SavedSample(Sample(6, 4))
