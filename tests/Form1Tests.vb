@@ -32,6 +32,10 @@ Public Class Form1Tests
         AssertMirror(source, form.pic_FlipFlop.Image, True, True)
     End Sub
 
+    Private Shared Function ShownImages(ByVal form As Flip_Flopper.Form1) As Image()
+        Return {form.pic_SourceImage.Image, form.pic_Flip.Image, form.pic_Flop.Image, form.pic_FlipFlop.Image}
+    End Function
+
     Private Shared Function Shown(Optional ByVal source As Bitmap = Nothing) As Flip_Flopper.Form1
         Dim form As New Flip_Flopper.Form1()
         If source IsNot Nothing Then form.pic_SourceImage.Image = source
@@ -99,9 +103,9 @@ Public Class Form1Tests
         Dim path = TempPath(".dat")
         IO.File.WriteAllBytes(path, Convert.FromBase64String(contents))
         Using form = Shown()
-            Dim before = {form.pic_SourceImage.Image, form.pic_Flip.Image, form.pic_Flop.Image, form.pic_FlipFlop.Image}
+            Dim before = ShownImages(form)
             Assert.Equal("LOAD", ClickAndAnswer(form.btn_Load, path, 1))
-            Assert.Equal(before, {form.pic_SourceImage.Image, form.pic_Flip.Image, form.pic_Flop.Image, form.pic_FlipFlop.Image})
+            Assert.Equal(before, ShownImages(form))
         End Using
     End Sub
 
@@ -110,10 +114,10 @@ Public Class Form1Tests
         Dim path = SavedSample(Sample(6, 4))
         Using form = Shown()
             ClickAndAnswer(form.btn_Load, path)
-            Dim before = {form.pic_SourceImage.Image, form.pic_Flip.Image, form.pic_Flop.Image, form.pic_FlipFlop.Image}
+            Dim before = ShownImages(form)
             ClickAndAnswer(form.btn_Load, Nothing)
             Assert.Equal(path, form.pic_location)
-            Assert.Equal(before, {form.pic_SourceImage.Image, form.pic_Flip.Image, form.pic_Flop.Image, form.pic_FlipFlop.Image})
+            Assert.Equal(before, ShownImages(form))
         End Using
     End Sub
 
