@@ -44,7 +44,7 @@ Partial Class Form1
         Me.pic_Flip = New System.Windows.Forms.PictureBox()
         Me.pic_Flop = New System.Windows.Forms.PictureBox()
         Me.pic_SourceImage = New System.Windows.Forms.PictureBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btn_Exit = New System.Windows.Forms.Button()
         CType(Me.pic_PleaseWait, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pic_FlipFlop, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -276,23 +276,23 @@ Partial Class Form1
         Me.pic_SourceImage.TabIndex = 1
         Me.pic_SourceImage.TabStop = False
         '
-        'Button1
+        'btn_Exit
         '
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Button1.Location = New System.Drawing.Point(363, 492)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(50, 25)
-        Me.Button1.TabIndex = 22
-        Me.Button1.Text = "EXIT"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btn_Exit.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn_Exit.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btn_Exit.Location = New System.Drawing.Point(363, 492)
+        Me.btn_Exit.Name = "btn_Exit"
+        Me.btn_Exit.Size = New System.Drawing.Size(50, 25)
+        Me.btn_Exit.TabIndex = 22
+        Me.btn_Exit.Text = "EXIT"
+        Me.btn_Exit.UseVisualStyleBackColor = True
         '
         'Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(784, 562)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btn_Exit)
         Me.Controls.Add(Me.pic_PleaseWait)
         Me.Controls.Add(Me.Label11)
         Me.Controls.Add(Me.Label10)
@@ -349,6 +349,6 @@ Partial Class Form1
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents pic_PleaseWait As System.Windows.Forms.PictureBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btn_Exit As System.Windows.Forms.Button
 
 End Class

@@ -151,7 +151,7 @@ Public Class Form1Tests
     <Fact>
     Sub Exit_ClosesTheForm()
         Dim form = Shown()
-        form.Button1.PerformClick()
+        form.btn_Exit.PerformClick()
         Assert.True(form.IsDisposed)
     End Sub
 
