@@ -47,10 +47,9 @@ Public Class Form1Tests
     Sub Start_ShowsTheDefaultImageAndThreePreviewsOfItsSize()
         Using form = Shown()
             Dim size = Flip_Flopper.My.Resources.DefaultImage.Size
-            Assert.Equal(size, form.pic_SourceImage.Image.Size)
-            Assert.Equal(size, form.pic_Flip.Image.Size)
-            Assert.Equal(size, form.pic_Flop.Image.Size)
-            Assert.Equal(size, form.pic_FlipFlop.Image.Size)
+            For Each img In ShownImages(form)
+                Assert.Equal(size, img.Size)
+            Next
         End Using
     End Sub
 
